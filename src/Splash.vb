@@ -6,14 +6,14 @@ Public Class Splash
     Private Toggle As Boolean
 
     ' Used to store the high scores
-    Private Names() As String
-    Private Scores() As Integer
+    Private Names(4) As String
+    Private Scores(4) As Integer
     Private IndexNo As Integer
     Private OldLoc As Point
     Private HighScore As Boolean
     Private EnterString As String
-    Private Messages As Integer
-    Private Message() As String
+    Private Messages As Integer = 21
+    Private Message(21) As String
     Private LastMessage As Integer
 
 #End Region
