@@ -197,6 +197,8 @@ Public Class Splash
             If My.Settings.Name5 = EnterString Then My.Settings.Name5 = ""
 
             My.Settings.Save()
+            ' Reloads the table so the blanked entries are shown blank too
+            GetScores()
 
             DisplayScores()
         End If
