@@ -13,7 +13,7 @@ Public Class Splash
     Private HighScore As Boolean
     Private EnterString As String
     Private Messages As Integer = 21
-    Private Message(21) As String
+    Private Message(Messages) As String
     Private LastMessage As Integer
 
 #End Region
